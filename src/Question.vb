@@ -14,6 +14,7 @@ Public Class Question
         txtCmy.Text = Nothing
         txtUser.Text = Nothing
         txtPassword.Text = Nothing
+        btnCancel.Visible = True
 
         If m = 0 Then  'ONLY append MODE
 
@@ -130,7 +131,7 @@ Public Class Question
 
         If modeX = 0 Then   'We are in append mode IF =0
             If Me.chkSaveDetails.Checked Then
-                If txtCmy.Text = "AFC" Then
+                If txtCmy.Text.ToUpper.StartsWith("A") Then
                     My.Settings.lastCmy = txtCmy.Text
                     My.Settings.lastUser = txtUser.Text
                     My.Settings.lastUserPassword = txtPassword.Text
@@ -195,7 +196,7 @@ Public Class Question
             labUser.Visible = True
             txtPassword.Visible = True
             labPassword.Visible = True
-            If My.Settings.saveUserPassword Then
+            If My.Settings.saveCmyPassword Then
                 txtUser.Text = My.Settings.lastUser
                 txtPassword.Text = My.Settings.lastUserPassword
             End If

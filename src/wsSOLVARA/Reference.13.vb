@@ -173,12 +173,12 @@ Namespace wsSOLVARA
         End Sub
 
         '''<remarks/>
-        Public ReadOnly Property Result() As TermGrps.wsSOLVARA.BelsavikCtl
+        Public ReadOnly Property Result() As TermGrps.wsBELSAVIK.BelsavikCtl
             Get
                 ' A failed or cancelled call throws here, so check Error and Cancelled before
                 ' reading the access control record.
                 Me.RaiseExceptionIfNecessary()
-                Return CType(Me.results(0), TermGrps.wsSOLVARA.BelsavikCtl)
+                Return CType(Me.results(0), TermGrps.wsBELSAVIK.BelsavikCtl)
             End Get
         End Property
     End Class
