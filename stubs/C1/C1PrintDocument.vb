@@ -75,22 +75,29 @@ Namespace C1.C1PrintDocument
 
         Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
-            Dim g As Graphics = e.Graphics
-            g.PageUnit = GraphicsUnit.Inch
-            If printIndex < Pages.Count Then
-                For Each it As RenderItem In Pages(printIndex)
-                    If it.Text Is Nothing Then
-                        Using pen As New Pen(Color.Black, 0.01F)
-                            g.DrawLine(pen, it.X, it.Y, it.X2, it.Y2)
-                        End Using
-                    Else
-                        Using sf As New StringFormat(StringFormatFlags.NoWrap), br As New SolidBrush(it.Color)
-                            sf.Alignment = CType(it.Align, StringAlignment)
-                            g.DrawString(it.Text, it.Font, br, New RectangleF(it.X, it.Y, it.Width, it.Font.GetHeight(g)), sf)
-                        End Using
+            ' The page is drawn on a 200 dpi image in hundredths of an inch, then the image on the
+            ' printer: Mono's printer graphics places text at another scale than lines.
+            Dim w As Integer = e.PageBounds.Width, h As Integer = e.PageBounds.Height
+            Using bmp As New Bitmap(w * 2, h * 2)
+                bmp.SetResolution(100, 100)
+                Using g As Graphics = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    g.ScaleTransform(2, 2)
+                    If printIndex < Pages.Count Then
+                        For Each it As RenderItem In Pages(printIndex)
+                            If it.Text Is Nothing Then
+                                g.DrawLine(Pens.Black, it.X * 100, it.Y * 100, it.X2 * 100, it.Y2 * 100)
+                            Else
+                                Using sf As New StringFormat(StringFormatFlags.NoWrap), br As New SolidBrush(it.Color)
+                                    sf.Alignment = CType(it.Align, StringAlignment)
+                                    g.DrawString(it.Text, it.Font, br, New RectangleF(it.X * 100, it.Y * 100, it.Width * 100, it.Font.GetHeight(100)), sf)
+                                End Using
+                            End If
+                        Next
                     End If
-                Next
-            End If
+                End Using
+                e.Graphics.DrawImage(bmp, 0, 0, w, h)
+            End Using
             printIndex += 1
             e.HasMorePages = printIndex < Pages.Count
         End Sub

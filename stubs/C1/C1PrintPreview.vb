@@ -107,6 +107,14 @@ Namespace C1.Win.C1PrintPreview
             doc.Print(showDialog)
         End Sub
 
+        ''' <summary>The buttons have no images here, so they show their tool tips as text.</summary>
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            MyBase.OnLoad(e)
+            For Each b As ToolBarButton In ToolBar.Buttons
+                b.Text = b.ToolTipText
+            Next
+        End Sub
+
         Private Sub GoToPage(ByVal page As Integer)
             Dim last As Integer = If(doc Is Nothing, 0, doc.Pages.Count - 1)
             PreviewPane.StartPage = Math.Max(0, Math.Min(page, last))
