@@ -29,6 +29,8 @@ Namespace C1.C1PrintDocument
         Public Property DefaultUnit As UnitTypeEnum = UnitTypeEnum.Inch
         ''' <summary>What was rendered, page by page; it stays after EndDoc and Dispose.</summary>
         Public ReadOnly Property Pages As New List(Of List(Of RenderItem))
+        ''' <summary>The document last sent to the printer by Print.</summary>
+        Public Shared Property LastPrinted As C1PrintDocument
         Private printIndex As Integer
 
         Public ReadOnly Property PageSettings As PageSettings
@@ -50,7 +52,7 @@ Namespace C1.C1PrintDocument
         End Sub
 
         Public Sub RenderDirectText(ByVal x As Single, ByVal y As Single, ByVal text As String, ByVal width As Single, ByVal font As Font, ByVal color As Color, ByVal align As AlignHorzEnum)
-            Pages(Pages.Count - 1).Add(New RenderItem With {.X = x, .Y = y, .Width = width, .Text = text, .Font = font, .Color = color, .Align = align})
+            Pages(Pages.Count - 1).Add(New RenderItem With {.X = x, .Y = y, .Width = width, .Text = If(text, ""), .Font = font, .Color = color, .Align = align})
         End Sub
 
         Public Sub RenderDirectLine(ByVal x1 As Single, ByVal y1 As Single, ByVal x2 As Single, ByVal y2 As Single)
@@ -65,6 +67,7 @@ Namespace C1.C1PrintDocument
                 End Using
             End If
             Print()
+            LastPrinted = Me
         End Sub
 
         Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)

@@ -92,16 +92,13 @@ Namespace C1.Win.C1PrintPreview
             End Set
         End Property
 
-        Public ReadOnly Property PageSettings As PageSettings
-            Get
-                If doc Is Nothing Then Return New PageSettings
-                Return doc.PageSettings
-            End Get
-        End Property
+        ''' <summary>The preview's own settings: its printer is the one Print uses.</summary>
+        Public ReadOnly Property PageSettings As New PageSettings
 
-        ''' <summary>Prints the document: copies times, from page fromPage (1 for the first).</summary>
+        ''' <summary>Prints the document on the preview's printer: copies times, from page fromPage (1 for the first).</summary>
         Public Sub Print(ByVal showDialog As Boolean, ByVal copies As Integer, ByVal fromPage As Integer)
             If doc Is Nothing Then Return
+            doc.PrinterSettings.PrinterName = PageSettings.PrinterSettings.PrinterName
             doc.PrinterSettings.Copies = CShort(copies)
             doc.PrinterSettings.FromPage = fromPage
             doc.Print(showDialog)
