@@ -10,4 +10,4 @@ mono "$bin/SolvaraServer.exe" 8085 "$bin/sample.xml" &
 server=$!
 trap 'kill $server' EXIT
 sleep 2
-MONO_IOMAP=all mono "$bin/TermGrps.exe"
+mono "$bin/TermGrps.exe"

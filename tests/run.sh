@@ -12,7 +12,7 @@ if ! lpstat -d 2>/dev/null | grep -q "destination: PDF"; then
 fi
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 out=$(mktemp)
-MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/TermGrps.Tests/bin/Debug/net48/TermGrps.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/TermGrps.Tests/bin/Debug/net48/TermGrps.Tests.dll -noshadow -parallel none 2>&1 | tee "$out"
 summary=$(grep -E "Total: [0-9]+" "$out" | tail -1)
 rm -f "$out"
 [ -n "$summary" ] || { echo "0 passed, 1 failed"; exit 1; }

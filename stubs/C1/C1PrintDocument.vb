@@ -73,6 +73,13 @@ Namespace C1.C1PrintDocument
         Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)
             MyBase.OnBeginPrint(e)
             OriginAtMargins = True
+            ' Mono does not turn the page for landscape, so a landscape page goes as a turned paper size.
+            With DefaultPageSettings
+                If .Landscape Then
+                    .PaperSize = New PaperSize("Landscape", .PaperSize.Height, .PaperSize.Width)
+                    .Landscape = False
+                End If
+            End With
             printIndex = Math.Max(0, PrinterSettings.FromPage - 1)
         End Sub
 
