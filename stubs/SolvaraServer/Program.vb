@@ -76,9 +76,14 @@ Module Program
         Return dat <> "" AndAlso String.CompareOrdinal(dat, sDt) >= 0 AndAlso String.CompareOrdinal(dat, eDt) <= 0
     End Function
 
+    ''' <summary>All the data file's transactions.</summary>
+    Private Function AllRows() As IEnumerable(Of transactioninfo)
+        Return data.<trx>.Select(Function(e) Fill(Of transactioninfo)(e))
+    End Function
+
     ''' <summary>The data file's transactions struck in the range, for lid 0 (any) or lid, org "" (any) or org, grp "" (any) or grp.</summary>
     Private Function Struck(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal sDt As String, ByVal eDt As String) As List(Of transactioninfo)
-        Return data.<trx>.Select(Function(e) Fill(Of transactioninfo)(e)).Where(Function(r) (lid = 0 OrElse r.lid = lid) AndAlso (org = "" OrElse r.org = org) AndAlso (grp = "" OrElse r.grp = grp) AndAlso InRange(r.dat, sDt, eDt)).ToList()
+        Return AllRows().Where(Function(r) (lid = 0 OrElse r.lid = lid) AndAlso (org = "" OrElse r.org = org) AndAlso (grp = "" OrElse r.grp = grp) AndAlso InRange(r.dat, sDt, eDt)).ToList()
     End Function
 
     Private Function GetCommunity(ByVal cmy As String, ByVal usr As String, ByVal pwd As String) As Community
@@ -94,8 +99,12 @@ Module Program
         If Not ok Then Return New Community With {.exm = "wrong password"}
         Return New Community With {.exm = "success", .exc = c.@exc, .org = c.<org>.Select(Function(o) New orginfo With {
             .org = o.@org, .exx = Double.Parse(o.@exx, CultureInfo.InvariantCulture), .grp = o.<grp>.Select(Function(g) New grpinfo With {
-                .grp = g.@grp, .nvn = g.<ven>.Count(), .ven = g.<ven>.Select(Function(v) Fill(Of veninfo)(v)).Select(Function(v) New veninfo With {
-                    .lid = v.lid, .org = o.@org, .grp = g.@grp, .ven = v.ven, .typ = v.typ, .bal = v.bal, .csh = v.csh, .acc = v.acc, .pin = v.pin, .flg = v.flg}).ToArray()}).ToArray()}).ToArray()}
+                .grp = g.@grp, .nvn = g.<ven>.Count(), .ven = g.<ven>.Select(Function(e)
+                                                                                  Dim v As veninfo = Fill(Of veninfo)(e)
+                                                                                  v.org = o.@org
+                                                                                  v.grp = g.@grp
+                                                                                  Return v
+                                                                              End Function).ToArray()}).ToArray()}).ToArray()}
     End Function
 
     Private Function GetTransactions(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal sDt As String, ByVal eDt As String) As Transactions
@@ -105,7 +114,7 @@ Module Program
 
     ''' <summary>Rows struck at lid in the range, and rows cashed at lid in the range, those struck before it too.</summary>
     Private Function GetCashReport(ByVal lid As Long, ByVal sDt As String, ByVal eDt As String) As Transactions
-        Dim rows As List(Of transactioninfo) = data.<trx>.Select(Function(e) Fill(Of transactioninfo)(e)).Where(Function(r) (r.lid = lid AndAlso InRange(r.dat, sDt, eDt)) OrElse (r.ldx = lid AndAlso InRange(r.cdt, sDt, eDt))).ToList()
+        Dim rows As List(Of transactioninfo) = AllRows().Where(Function(r) (r.lid = lid AndAlso InRange(r.dat, sDt, eDt)) OrElse (r.ldx = lid AndAlso InRange(r.cdt, sDt, eDt))).ToList()
         Return New Transactions With {.exm = "success", .ntx = rows.Count, .trx = rows.ToArray()}
     End Function
 
