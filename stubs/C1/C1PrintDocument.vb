@@ -66,6 +66,8 @@ Namespace C1.C1PrintDocument
                     If dlg.ShowDialog() <> DialogResult.OK Then Return
                 End Using
             End If
+            ' The preview pane leaves its own controller on the document once it has drawn the pages.
+            PrintController = New StandardPrintController
             Print()
             LastPrinted = Me
         End Sub

@@ -169,8 +169,16 @@ Public Class PrintTests
                    prt.printTransactionDate()
                    Dim doc As C1PrintDocument = Shown(prt)
                    Assert.True(prt.Visible)
+                   Application.DoEvents()        ' the preview draws its pages, as the user sees them
+                   Dim pdfs As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+                   Dim before As Integer = If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs).Length, 0)
                    Ctl(Of Button)(prt, "btnPrint").PerformClick()
                    Assert.Same(doc, C1PrintDocument.LastPrinted)
+                   Dim waited As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
+                   Do Until IO.Directory.Exists(pdfs) AndAlso IO.Directory.GetFiles(pdfs).Length > before OrElse waited.Elapsed.TotalSeconds > 30
+                       Threading.Thread.Sleep(200)
+                   Loop
+                   Assert.True(IO.Directory.GetFiles(pdfs).Length > before, "no PDF from the printer after PRINT")
                    Dim bar As TrackBar = Ctl(Of TrackBar)(prt, "tBar")
                    bar.Value = 150
                    GetType(TermGrpsPrint).GetMethod("tBar_Scroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(prt, {bar, EventArgs.Empty})
