@@ -8,6 +8,7 @@ Public Class Question
 
         Me.Text = tle
         modeX = m
+        RetValue = False
 
         msg = msg.Replace("|", vbNewLine)
         labTitle.Text = msg
@@ -65,8 +66,8 @@ Public Class Question
         End If
 
 
-        Me.ShowDialog()
         Me.TopMost = True
+        Me.ShowDialog()
         Return RetValue
 
     End Function
@@ -134,10 +135,10 @@ Public Class Question
                 If txtCmy.Text.ToUpper.StartsWith("A") Then
                     My.Settings.lastCmy = txtCmy.Text
                     My.Settings.lastUser = txtUser.Text
-                    My.Settings.lastUserPassword = txtPassword.Text
+                    My.Settings.lastUserPassword = Protect(txtPassword.Text)
                 Else
                     My.Settings.lastCmy = txtCmy.Text
-                    My.Settings.lastCmyPassword = txtPassword.Text
+                    My.Settings.lastCmyPassword = Protect(txtPassword.Text)
                 End If
                 My.Settings.Save()
             End If
@@ -170,10 +171,12 @@ Public Class Question
 
         If Not txtCmy.Text.ToUpper.StartsWith("A") And txtCmy.Text.Length = 1 Then
             Me.chkSaveDetails.Visible = True
-            labTitle.Text &= " / PASSWORD" & vbNewLine
-            labTitle.Text &= vbNewLine
-            labTitle.Text &= vbNewLine
-            labTitle.Text &= "PASSWORDS ARE CASE SENSITIVE"
+            If Not labTitle.Text.EndsWith("PASSWORDS ARE CASE SENSITIVE") Then
+                labTitle.Text &= " / PASSWORD" & vbNewLine
+                labTitle.Text &= vbNewLine
+                labTitle.Text &= vbNewLine
+                labTitle.Text &= "PASSWORDS ARE CASE SENSITIVE"
+            End If
 
             txtCmy.Size = New Size(143, 26)
             labUser.Visible = False
@@ -183,25 +186,43 @@ Public Class Question
             txtPassword.Size = New Size(143, 26)
             txtPassword.Location = New Point(179, 160)
             txtPassword.Visible = True
-            If My.Settings.saveCmyPassword Then txtPassword.Text = My.Settings.lastCmyPassword
+            If My.Settings.saveCmyPassword Then txtPassword.Text = Unprotect(My.Settings.lastCmyPassword)
 
         ElseIf txtCmy.Text.Length = 1 Then
             Me.chkSaveDetails.Visible = True
             txtCmy.Size = New Size(93, 26)
-            labTitle.Text &= " / PASSWORD" & vbNewLine
-            labTitle.Text &= vbNewLine
-            labTitle.Text &= vbNewLine
-            labTitle.Text &= "PASSWORDS ARE CASE SENSITIVE"
+            If Not labTitle.Text.EndsWith("PASSWORDS ARE CASE SENSITIVE") Then
+                labTitle.Text &= " / PASSWORD" & vbNewLine
+                labTitle.Text &= vbNewLine
+                labTitle.Text &= vbNewLine
+                labTitle.Text &= "PASSWORDS ARE CASE SENSITIVE"
+            End If
             txtUser.Visible = True
             labUser.Visible = True
             txtPassword.Visible = True
             labPassword.Visible = True
             If My.Settings.saveCmyPassword Then
                 txtUser.Text = My.Settings.lastUser
-                txtPassword.Text = My.Settings.lastUserPassword
+                txtPassword.Text = Unprotect(My.Settings.lastUserPassword)
             End If
 
         End If
 
     End Sub
+
+    ''' <summary>A password as the settings file keeps it: encrypted for the current user, in Base64.</summary>
+    Private Shared Function Protect(ByVal pwd As String) As String
+        Return Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(pwd), Nothing, DataProtectionScope.CurrentUser))
+    End Function
+
+    ''' <summary>A saved password in clear; "" where none is saved or it is not in the encrypted form.</summary>
+    Private Shared Function Unprotect(ByVal saved As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(saved), Nothing, DataProtectionScope.CurrentUser))
+        Catch ex As FormatException
+            Return ""
+        Catch ex As CryptographicException
+            Return ""
+        End Try
+    End Function
 End Class

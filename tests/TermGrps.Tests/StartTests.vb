@@ -56,11 +56,15 @@ Public Class StartTests
         Ui.Run(Sub()
                    Assert.Equal(0, Answering(Sub() TermGrpsModule.Main(), Sub(q) Ctl(Of Button)(q, "btnCancel").PerformClick()))
                    Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is TermGrpsMain AndAlso f.Visible)
+                   ' After a message answered with OK, the window's close button cancels the login as well.
+                   Answering(Sub() qa.Answer("||NOTICE", Qax.Presets.onlyOK, "", 0, 0, 408, 496), Sub(q) Dismiss(q))
+                   Assert.Equal(0, Answering(Sub() ans = qes.message(0, "LOGIN", "ENTER COMMUNITY"), Sub(q) q.Close()))
+                   Assert.False(ans)
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub SaveDetails_OffersTheUserAndPasswordAtTheNextLogin()
+    Public Sub SaveDetails_OffersTheUserAndPasswordAtTheNextLogin_WithThePasswordNotSavedInClear()
         Ui.Run(Sub()
                    Dim offered As String() = Nothing
                    Answering(Sub() qes.message(0, "LOGIN", "ENTER COMMUNITY"),
@@ -76,6 +80,9 @@ Public Class StartTests
                            Ctl(Of Button)(q, "btnCancel").PerformClick()
                        End Sub)
                    Assert.Equal({"ann", "annpw"}, offered)
+                   Dim saved As Configuration.ApplicationSettingsBase = GetType(Question).Assembly.GetType("TermGrps.My.MySettings").GetProperty("Default").GetValue(Nothing)
+                   saved.Reload()
+                   Assert.NotEqual("annpw", CStr(saved("lastUserPassword")))
                End Sub)
     End Sub
 
