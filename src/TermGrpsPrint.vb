@@ -176,6 +176,7 @@ Partial Public Class TermGrpsPrint
 
         Catch ex As Exception
             ans = qa.Answer("||VENUE LIST||" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            pd.Dispose()
         End Try
     End Sub
 
@@ -281,6 +282,7 @@ Partial Public Class TermGrpsPrint
 
         Catch ex As Exception
             ans = qa.Answer("PRINT EXCEPTION||" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            pd.Dispose()
         End Try
     End Sub
 
@@ -403,6 +405,7 @@ Partial Public Class TermGrpsPrint
 
         Catch ex As Exception
             ans = qa.Answer("||TRANSACTIONS VENUE||" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            pd.Dispose()
         End Try
 
     End Sub
@@ -665,7 +668,7 @@ Partial Public Class TermGrpsPrint
                     .RenderDirectText(5.7, y, "Settled", 1, f8r, Color.Black, AlignHorzEnum.Center)
                     .RenderDirectText(6.7, y, "Total", 1, f8r, Color.Black, AlignHorzEnum.Center)
                     y += 0.15
-                    .RenderDirectLine(0.8, y, 7.7, 1.15)
+                    .RenderDirectLine(0.8, y, 7.7, y)
 
                     y += 0.05
                     .RenderDirectText(0.8, y, "Amount", 1, f8r, Color.Black, AlignHorzEnum.Left)
@@ -694,7 +697,7 @@ Partial Public Class TermGrpsPrint
                     .RenderDirectText(6.7, y, ds.cntT.ToString, 1, f8b, Color.Black, AlignHorzEnum.Center)
 
                     y += 0.15
-                    .RenderDirectLine(0.8, y, 7.7, 1.75)
+                    .RenderDirectLine(0.8, y, 7.7, y)
 
                     y = 2.0
                     .RenderDirectText(0.8, y, "SPORT", 1, f10b, Color.Black, AlignHorzEnum.Left)
@@ -798,6 +801,7 @@ Partial Public Class TermGrpsPrint
 
         Catch ex As Exception
             ans = qa.Answer("TRANSACTION DISTRIBUTION REPORT " & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            pd.Dispose()
         End Try
     End Sub
 
@@ -916,6 +920,7 @@ Partial Public Class TermGrpsPrint
 
         Catch ex As Exception
             ans = qa.Answer("||TRANSACTIONS DATE||" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            pd.Dispose()
         End Try
     End Sub
 
