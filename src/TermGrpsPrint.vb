@@ -62,14 +62,13 @@ Partial Public Class TermGrpsPrint
 
     Public Sub printVenueList()
         Try
-            Dim vx As String
-            Dim v10 As String
-            Dim v8 As String
-            Dim vf As String
+            Dim balText As String
+            Dim title As String
+            Dim cshText As String
+            Dim flgText As String
             Dim vbal As Double
             Dim vcsh As Double
             Dim vacc As String
-            Dim lid As Integer
             Dim vlid As Long
             Dim vid As Integer
             Dim vpin As String
@@ -79,7 +78,6 @@ Partial Public Class TermGrpsPrint
             Dim vtyp As String
             Dim vflg As Integer
             Dim y As Single
-            Dim ven As Integer
             Dim vdx As Integer
 
             pd = New C1PrintDocument
@@ -99,8 +97,8 @@ Partial Public Class TermGrpsPrint
 
                 '' print header
                 '
-                v10 = TheHeader() & " VENUE LISTING" & " Dated: " & System.DateTime.Now
-                .RenderDirectText(1, 0.7, v10, 8, f10b, Color.Black, AlignHorzEnum.Left)
+                title = TheHeader() & " VENUE LISTING" & " Dated: " & System.DateTime.Now
+                .RenderDirectText(1, 0.7, title, 8, f10b, Color.Black, AlignHorzEnum.Left)
 
                 ''  print colnames
                 '
@@ -122,41 +120,39 @@ Partial Public Class TermGrpsPrint
 
                 ''  print venue listing
                 '
-                lid = odx
-                ven = gdx
                 ' The venues are zero-based, from 0 through nvn − 1. With no venues only the
                 ' header and closing rule print.
                 For vdx = 0 To cy.org(odx).grp(gdx).nvn - 1
 
                     y += 0.15
-                    vlid = cy.org(lid).grp(ven).ven(vdx).lid
-                    vorg = cy.org(lid).grp(ven).ven(vdx).org
-                    vgrp = cy.org(lid).grp(ven).ven(vdx).grp
-                    vven = cy.org(lid).grp(ven).ven(vdx).ven
-                    vtyp = cy.org(lid).grp(ven).ven(vdx).typ
-                    vbal = cy.org(lid).grp(ven).ven(vdx).bal
-                    vcsh = cy.org(lid).grp(ven).ven(vdx).csh
-                    vacc = cy.org(lid).grp(ven).ven(vdx).acc
-                    vpin = cy.org(lid).grp(ven).ven(vdx).pin
-                    vflg = cy.org(lid).grp(ven).ven(vdx).flg
+                    vlid = cy.org(odx).grp(gdx).ven(vdx).lid
+                    vorg = cy.org(odx).grp(gdx).ven(vdx).org
+                    vgrp = cy.org(odx).grp(gdx).ven(vdx).grp
+                    vven = cy.org(odx).grp(gdx).ven(vdx).ven
+                    vtyp = cy.org(odx).grp(gdx).ven(vdx).typ
+                    vbal = cy.org(odx).grp(gdx).ven(vdx).bal
+                    vcsh = cy.org(odx).grp(gdx).ven(vdx).csh
+                    vacc = cy.org(odx).grp(gdx).ven(vdx).acc
+                    vpin = cy.org(odx).grp(gdx).ven(vdx).pin
+                    vflg = cy.org(odx).grp(gdx).ven(vdx).flg
 
-                    ' Under Option Strict Off the text of vlid is converted back to Integer. A lid
-                    ' beyond the Integer range throws here and is reported by the Catch.
-                    vid = vlid.ToString
-                    vx = EditDouble(vbal)
-                    v8 = EditDouble(vcsh)
-                    vf = vflg.ToString
+                    ' Under Option Strict Off vlid is narrowed to Integer. A lid beyond the Integer
+                    ' range throws here and is reported by the Catch.
+                    vid = vlid
+                    balText = EditDouble(vbal)
+                    cshText = EditDouble(vcsh)
+                    flgText = vflg.ToString
 
                     .RenderDirectText(1, y, vorg, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' venue adm
                     .RenderDirectText(1.8, y, vgrp, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' group
                     .RenderDirectText(2.4, y, vven, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' venue
                     .RenderDirectText(3.2, y, vid, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' hub id
                     .RenderDirectText(3.7, y, vtyp, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' type
-                    .RenderDirectText(4.0, y, vx, 0.5, f8r, Color.Black, AlignHorzEnum.Center)                              ' balance
-                    .RenderDirectText(4.5, y, v8, 0.5, f8r, Color.Black, AlignHorzEnum.Center)                              ' cash surplus
+                    .RenderDirectText(4.0, y, balText, 0.5, f8r, Color.Black, AlignHorzEnum.Center)                              ' balance
+                    .RenderDirectText(4.5, y, cshText, 0.5, f8r, Color.Black, AlignHorzEnum.Center)                              ' cash surplus
                     .RenderDirectText(5.2, y, vacc, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' Acct#
                     .RenderDirectText(5.7, y, vpin, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' Pin#
-                    .RenderDirectText(6.1, y, vf, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' Flag
+                    .RenderDirectText(6.1, y, flgText, 1, f8r, Color.Black, AlignHorzEnum.Left)                              ' Flag
                 Next vdx
                 y += 0.18
                 .RenderDirectLine(1, y, 6.1, y)
@@ -260,9 +256,9 @@ Partial Public Class TermGrpsPrint
 
                     .RenderDirectLine(0.5, y + 0.2, 10.5, y + 0.2)                                   ' underline
                     y = y + 0.3
-                    .RenderDirectText(ix + 5.4, y, EditDouble(CStr(samt)), 0.5, f8b, Color.Black, AlignHorzEnum.Center)           ' amt
-                    .RenderDirectText(ix + 5.8, y, EditDouble(CStr(spay)), 0.5, f8b, Color.Black, AlignHorzEnum.Center)           ' pay
-                    .RenderDirectText(ix + 6.2, y, EditDouble(CStr(srfd)), 0.5, f8b, Color.Black, AlignHorzEnum.Center)           ' rfd
+                    .RenderDirectText(ix + 5.4, y, EditDouble(samt), 0.5, f8b, Color.Black, AlignHorzEnum.Center)           ' amt
+                    .RenderDirectText(ix + 5.8, y, EditDouble(spay), 0.5, f8b, Color.Black, AlignHorzEnum.Center)           ' pay
+                    .RenderDirectText(ix + 6.2, y, EditDouble(srfd), 0.5, f8b, Color.Black, AlignHorzEnum.Center)           ' rfd
 
                 End If
 
@@ -293,8 +289,6 @@ Partial Public Class TermGrpsPrint
             Dim vdx As Integer
             Dim vven As String
             Dim vvn As wsSOLVARA.VenueSummary
-
-            vvn = New wsSOLVARA.VenueSummary
 
             pd = New C1PrintDocument
 
@@ -363,15 +357,15 @@ Partial Public Class TermGrpsPrint
                         pay = vvn.trx(vdx).pay
                         avg = vvn.trx(vdx).avg
 
-                        vcnt = EditDouble(CStr(cnt))
-                        vamt = EditDouble(CStr(amt))
-                        vpay = EditDouble(CStr(pay))
-                        vavg = EditDouble(CStr(avg))
+                        vcnt = EditDouble(cnt)
+                        vamt = EditDouble(amt)
+                        vpay = EditDouble(pay)
+                        vavg = EditDouble(avg)
 
                         .RenderDirectText(0.8, y, vven, 1, f8b, Color.Black, AlignHorzEnum.Left)                                   ' venue
                         .RenderDirectText(1.6, y, vamt, 1, f8b, Color.Black, AlignHorzEnum.Center)       ' amount
                         .RenderDirectText(2.4, y, vpay, 1, f8b, Color.Black, AlignHorzEnum.Center)       ' payout
-                        .RenderDirectText(3.2, y, vcnt.ToString, 1, f8b, Color.Black, AlignHorzEnum.Center)       ' count
+                        .RenderDirectText(3.2, y, vcnt, 1, f8b, Color.Black, AlignHorzEnum.Center)       ' count
                         .RenderDirectText(4.0, y, vavg, 1, f8b, Color.Black, AlignHorzEnum.Center)       ' average bet
                     Next vdx
 
@@ -379,13 +373,13 @@ Partial Public Class TermGrpsPrint
                     .RenderDirectLine(0.8, y, 5, y)
 
                     vcnt = icnt.ToString
-                    vamt = EditDouble(CStr(iamt))
-                    vpay = EditDouble(CStr(ipay))
-                    vavg = EditDouble(CStr(iavg))
+                    vamt = EditDouble(iamt)
+                    vpay = EditDouble(ipay)
+                    vavg = EditDouble(iavg)
 
                     .RenderDirectText(1.6, y, vamt, 1, f8b, Color.Black, AlignHorzEnum.Center)
                     .RenderDirectText(2.4, y, vpay, 1, f8b, Color.Black, AlignHorzEnum.Center)
-                    .RenderDirectText(3.2, y, vcnt.ToString, 1, f8b, Color.Black, AlignHorzEnum.Center)
+                    .RenderDirectText(3.2, y, vcnt, 1, f8b, Color.Black, AlignHorzEnum.Center)
                     .RenderDirectText(4.0, y, vavg, 1, f8b, Color.Black, AlignHorzEnum.Center)
                     y += 0.18
                     .RenderDirectLine(0.8, y, 5, y)
@@ -566,15 +560,15 @@ Partial Public Class TermGrpsPrint
                     ' For example, jx becomes 1.9, jx + 2 spans 3.9 to 4.9 (Cash In) and jx + 3
                     ' spans 4.9 to 5.9 (Cash Out).
                     jx = jx - 0.2
-                    a = EditDouble(CStr(hbal))
+                    a = EditDouble(hbal)
                     .RenderDirectText(jx + 3, y + 0.2, a, 1, f10b, Color.Black, AlignHorzEnum.Center)           ' pre dated refunds
-                    a = EditDouble(CStr(pin))
+                    a = EditDouble(pin)
                     .RenderDirectText(jx + 3, y + 0.6, a, 1, f10b, Color.Black, AlignHorzEnum.Center)           ' pre dated payouts
-                    a = EditDouble(CStr(cash))
+                    a = EditDouble(cash)
                     .RenderDirectText(jx + 2, y + 1.0, a, 1, f10b, Color.Black, AlignHorzEnum.Center)           ' bets struck
-                    a = EditDouble(CStr(cin))
+                    a = EditDouble(cin)
                     .RenderDirectText(jx + 3, y + 1.4, a, 1, f10b, Color.Black, AlignHorzEnum.Center)           ' refunded
-                    a = EditDouble(CStr(cout))
+                    a = EditDouble(cout)
                     .RenderDirectText(jx + 3, y + 1.8, a, 1, f10b, Color.Black, AlignHorzEnum.Center)           ' paid
 
                     tot = cash
@@ -589,13 +583,13 @@ Partial Public Class TermGrpsPrint
                     ' For example, tot 120, hub 100 and rbal 10 give 30.
                     cdif = tot - hub + rbal
 
-                    a = EditDouble(CStr(tot))
+                    a = EditDouble(tot)
                     .RenderDirectText(jx + 2, y + 2.2, a, 1, f10b, Color.Black, AlignHorzEnum.Center)           ' total cash in
-                    a = EditDouble(CStr(hub))
+                    a = EditDouble(hub)
                     .RenderDirectText(jx + 3, y + 2.2, a, 1, f10b, Color.Black, AlignHorzEnum.Center)           ' total cash out
-                    a = EditDouble(CStr(rbal))
+                    a = EditDouble(rbal)
                     .RenderDirectText(jx + 2, y + 2.6, a, 1, f10b, Color.Black, AlignHorzEnum.Center)           ' tax held
-                    a = "Cash Difference = " & EditDouble(CStr(cdif))
+                    a = "Cash Difference = " & EditDouble(cdif)
                     .RenderDirectText(jx + 0.1, y + 2.9, a, 3.8, f10b, Color.Black, AlignHorzEnum.Left)           ' cash difference
 
                 End If
@@ -629,8 +623,6 @@ Partial Public Class TermGrpsPrint
         Dim ix As Single = 0
         Dim y As Single = 0
         Dim ds As wsSOLVARA.DayReport
-
-        ds = New wsSOLVARA.DayReport
 
         Try
             pd = New C1PrintDocument
@@ -814,8 +806,6 @@ Partial Public Class TermGrpsPrint
             Dim vdx As Integer
             Dim vves As wsSOLVARA.DateSummary
 
-            vves = New wsSOLVARA.DateSummary
-
             pd = New C1PrintDocument
 
             With pd
@@ -881,15 +871,15 @@ Partial Public Class TermGrpsPrint
                         pay = vves.trx(vdx).pay
                         avg = vves.trx(vdx).avg
 
-                        vcnt = EditDouble(CStr(cnt))
-                        vamt = EditDouble(CStr(amt))
-                        vpay = EditDouble(CStr(pay))
-                        vavg = EditDouble(CStr(avg))
+                        vcnt = EditDouble(cnt)
+                        vamt = EditDouble(amt)
+                        vpay = EditDouble(pay)
+                        vavg = EditDouble(avg)
 
                         .RenderDirectText(0.8, y, dat, 1, f8b, Color.Black, AlignHorzEnum.Left)                                   ' Dates
                         .RenderDirectText(1.6, y, vamt, 1, f8b, Color.Black, AlignHorzEnum.Center)     ' amount
                         .RenderDirectText(2.4, y, vpay, 1, f8b, Color.Black, AlignHorzEnum.Center)        ' payout
-                        .RenderDirectText(3.2, y, vcnt.ToString, 1, f8b, Color.Black, AlignHorzEnum.Center)      ' count
+                        .RenderDirectText(3.2, y, vcnt, 1, f8b, Color.Black, AlignHorzEnum.Center)      ' count
                         .RenderDirectText(4.0, y, vavg, 1, f8b, Color.Black, AlignHorzEnum.Center)   ' average bet
                     Next vdx
 
@@ -897,13 +887,13 @@ Partial Public Class TermGrpsPrint
                     .RenderDirectLine(0.8, y, 5, y)
 
                     vcnt = icnt.ToString
-                    vamt = EditDouble(CStr(iamt))
-                    vpay = EditDouble(CStr(ipay))
-                    vavg = EditDouble(CStr(iavg))
+                    vamt = EditDouble(iamt)
+                    vpay = EditDouble(ipay)
+                    vavg = EditDouble(iavg)
 
                     .RenderDirectText(1.6, y, vamt, 1, f8b, Color.Black, AlignHorzEnum.Center)
                     .RenderDirectText(2.4, y, vpay, 1, f8b, Color.Black, AlignHorzEnum.Center)
-                    .RenderDirectText(3.2, y, vcnt.ToString, 1, f8b, Color.Black, AlignHorzEnum.Center)
+                    .RenderDirectText(3.2, y, vcnt, 1, f8b, Color.Black, AlignHorzEnum.Center)
                     .RenderDirectText(4.0, y, vavg, 1, f8b, Color.Black, AlignHorzEnum.Center)
                     y += 0.18
                     .RenderDirectLine(0.8, y, 5, y)
@@ -1010,9 +1000,9 @@ Partial Public Class TermGrpsPrint
         ' The name is cut before "(" and the character just before it is dropped too. For example,
         ' "Ascot (GB)" has "(" at 6 and keeps Substring(0, 5) = "Ascot". This changes the field
         ' xtrk, so RenderTransaction must run after ReadTransaction for each row.
-        Dim trk As Integer = xtrk.IndexOf("(")
-        If trk >= 0 Then
-            xtrk = xtrk.Substring(0, trk - 1)          ' compress track name
+        Dim paren As Integer = xtrk.IndexOf("(")
+        If paren >= 0 Then
+            xtrk = xtrk.Substring(0, paren - 1)          ' compress track name
         End If
 
         With pd
@@ -1033,14 +1023,14 @@ Partial Public Class TermGrpsPrint
             ' ",WT," is shortened to "/" before the length test below, so the shorter text decides
             ' the font.
             xtxt = Replace(xtxt, ",WT,", "/")
-            Dim yy As Integer = Len(xtxt)
+            Dim txtLen As Integer = Len(xtxt)
             ' The font gets smaller as the text gets longer so it stays within the 2-inch cell:
             ' over 34 characters uses f5r, 29 to 34 f6r, 23 to 28 f7r, otherwise f8r.
-            If yy > 34 Then
+            If txtLen > 34 Then
                 .RenderDirectText(ix + 4.13, iy, xtxt, 2, f5r, Color.Black, AlignHorzEnum.Left) ' text
-            ElseIf yy > 28 Then
+            ElseIf txtLen > 28 Then
                 .RenderDirectText(ix + 4.1, iy, xtxt, 2, f6r, Color.Black, AlignHorzEnum.Left) ' text
-            ElseIf yy > 22 Then
+            ElseIf txtLen > 22 Then
                 .RenderDirectText(ix + 4.1, iy, xtxt, 2, f7r, Color.Black, AlignHorzEnum.Left) ' text
 
             Else
