@@ -156,8 +156,8 @@ Public Class Question
     End Sub
 
     Private Sub txtOut_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtOut.KeyPress
-        ' Handle the Enter key 13 separately from other keys
-        If e.KeyChar = ChrW(13) Then
+        ' Handle the Enter key separately from other keys
+        If e.KeyChar = ControlChars.Cr Then
             e.Handled = True
             RetValue = True
             textOut = Me.txtOut.Text.Trim

@@ -70,8 +70,7 @@ Partial Public Class TermResult
     End Sub
 
     Public Sub DisplayAresult(ByVal rs As TermGrps.wsSOLVARA.RaceResult)
-        Dim r, n As Integer
-        n = 0   ' default number of extra results
+        Dim r As Integer
         ' Clearing first stops a previous race's labels showing when this race has fewer extra
         ' results.
         ClearResult()
